@@ -1,0 +1,11 @@
+Public Class CONTRACTION_BRUSQUE
+    ''' <summary>
+    ''' Cc 0.624 gives K 0.610624; blank fields read as 0.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        'Calcul du "K"
+        K.Text = 1 - (Val(CC.Text)) ^ 2
+        'Perte de charge singulliére 
+        PS.Text = (1 - (Val(CC.Text)) ^ 2) * ((Val(V.Text)) ^ 2) / (2 * Val(G.Text))
+    End Sub
+End Class
