@@ -50,7 +50,7 @@ Public Class Form4
 
         Try
             Dim mail As New MailMessage()
-            Dim Smtpserver As New SmtpClient("smtp.gmail.com")
+            Dim Smtpserver As New SmtpClient()
             mail.From = New MailAddress("contact@support.example")
             mail.To.Add("contact@support.example")
             mail.Subject = "Demande d'accés à l'Application HydrEau"
@@ -77,7 +77,7 @@ Public Class Form4
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
             Dim mail As New MailMessage()
-            Dim Smtpserver As New SmtpClient("smtp.gmail.com")
+            Dim Smtpserver As New SmtpClient()
             mail.From = New MailAddress("contact@support.example")
             mail.To.Add("contact@support.example")
             mail.Subject = "Demande d'accés à l'Application HydrEau"

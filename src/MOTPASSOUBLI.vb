@@ -19,7 +19,6 @@ Public Class MOTPASSOUBLI
             ' with EnableSsl but 465 would not.
             SMTP.Port = "587" 'TLS = 587 'SSL = 465
             SMTP.EnableSsl = True
-            SMTP.Host = "smtp.gmail.com"
 
             Message = New MailMessage
             Message.From = New MailAddress("support@mail.example")
