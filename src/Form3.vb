@@ -12,6 +12,9 @@ Public Class Form3
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' Under Mono the preview leaves its own controller on the document once it has drawn the
+        ' page, so the printer's is set again before printing.
+        PrintDocument1.PrintController = New Printing.StandardPrintController()
         PrintDocument1.Print()
     End Sub
 End Class

@@ -15,6 +15,11 @@ Public Class PrintTests
         Dim preview = CType(Opens(pump, "Button3", GetType(HydrEau.Form3)), HydrEau.Form3)
         Dim folder = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         IO.Directory.CreateDirectory(folder)
+        ' The window draws its preview before the user clicks.
+        For wait = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
         Dim clicked = Date.UtcNow.AddSeconds(-1)
         preview.Button1.PerformClick()
         ' cups-pdf names the file after the job's title, so a later print of the same note replaces it.
@@ -24,6 +29,7 @@ Public Class PrintTests
             If printed IsNot Nothing Then Exit For
             Threading.Thread.Sleep(200)
         Next
+        Assert.NotNull(printed)
         Threading.Thread.Sleep(500)
         Dim pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & printed & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim text = pdftotext.StandardOutput.ReadToEnd()
