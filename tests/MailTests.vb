@@ -11,7 +11,9 @@ Public Class MailTests
         Dim folder = IO.Path.Combine(Stubs, "run/mail/new")
         Dim before = IO.Directory.GetFiles(folder)
         Dim message = Dialog(click)
-        Dim file = IO.Directory.GetFiles(folder).Except(before).Single()
+        Dim received = IO.Directory.GetFiles(folder).Except(before).ToArray()
+        Assert.True(received.Length = 1, "Expected one mail, found " & received.Length & "; the form said: " & message)
+        Dim file = received(0)
         Return (message, ReadMail(file))
     End Function
 
