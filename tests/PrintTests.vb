@@ -43,6 +43,7 @@ Public Class PrintTests
     Public Sub NoteDeCalculWritesTheNoteToTheChosenFile()
         Dim pump = ComputedPumpHead()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "note-" & Guid.NewGuid().ToString("N") & ".txt")
+        ' Mono draws its own save dialog: the path goes into its file name box, then its Save button.
         Dim saveAs =
             Sub(dialog As Form)
                 Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pump.SaveFileDialog1)
