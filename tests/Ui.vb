@@ -61,6 +61,9 @@ Friend Module Ui
 
     ''' <summary>Clicks the menu's button and returns the form of that type that it opened.</summary>
     Friend Function Opens(menu As Form, button As String, expected As Type) As Form
+        For Each open In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is expected).ToList()
+            open.Close()
+        Next
         menu.Show()
         CType(menu.Controls(button), Button).PerformClick()
         Return Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType() Is expected AndAlso f.Visible)
