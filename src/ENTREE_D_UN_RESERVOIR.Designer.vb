@@ -35,7 +35,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(244, 221)
+        Me.Button1.Location = New System.Drawing.Point(244, 181)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 43
@@ -45,21 +45,21 @@ Partial Class ENTREE_D_UN_RESERVOIR
         'PS
         '
         Me.PS.BackColor = System.Drawing.Color.Yellow
-        Me.PS.Location = New System.Drawing.Point(319, 176)
+        Me.PS.Location = New System.Drawing.Point(319, 136)
         Me.PS.Name = "PS"
         Me.PS.Size = New System.Drawing.Size(183, 20)
         Me.PS.TabIndex = 36
         '
         'G
         '
-        Me.G.Location = New System.Drawing.Point(319, 107)
+        Me.G.Location = New System.Drawing.Point(319, 67)
         Me.G.Name = "G"
         Me.G.Size = New System.Drawing.Size(183, 20)
         Me.G.TabIndex = 37
         '
         'V
         '
-        Me.V.Location = New System.Drawing.Point(319, 72)
+        Me.V.Location = New System.Drawing.Point(319, 32)
         Me.V.Name = "V"
         Me.V.Size = New System.Drawing.Size(183, 20)
         Me.V.TabIndex = 39
@@ -67,7 +67,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         'K
         '
         Me.K.BackColor = System.Drawing.Color.Yellow
-        Me.K.Location = New System.Drawing.Point(319, 137)
+        Me.K.Location = New System.Drawing.Point(319, 97)
         Me.K.Name = "K"
         Me.K.Size = New System.Drawing.Size(183, 20)
         Me.K.TabIndex = 40
@@ -75,7 +75,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(95, 144)
+        Me.Label3.Location = New System.Drawing.Point(95, 104)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(137, 13)
         Me.Label3.TabIndex = 29
@@ -84,7 +84,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(95, 179)
+        Me.Label6.Location = New System.Drawing.Point(95, 139)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(162, 13)
         Me.Label6.TabIndex = 32
@@ -93,7 +93,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(95, 110)
+        Me.Label5.Location = New System.Drawing.Point(95, 70)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(127, 13)
         Me.Label5.TabIndex = 33
@@ -102,7 +102,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(95, 79)
+        Me.Label4.Location = New System.Drawing.Point(95, 39)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(77, 13)
         Me.Label4.TabIndex = 35
@@ -112,7 +112,7 @@ Partial Class ENTREE_D_UN_RESERVOIR
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(545, 273)
+        Me.ClientSize = New System.Drawing.Size(545, 233)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.PS)
         Me.Controls.Add(Me.G)
