@@ -51,9 +51,7 @@ Public Class MailTests
     Private Shared Function OpenRequest() As HydrEau.Form4
         Dim connection = Opens(DefaultForms.LoginForm1, "Button2", GetType(HydrEau.Form5))
         Dim request = CType(Opens(connection, "Button1", GetType(HydrEau.Form4)), HydrEau.Form4)
-        For Each pair In Fields
-            request.Controls(pair.Split("="c)(0)).Text = pair.Split("="c)(1)
-        Next
+        Fill(request, Fields)
         Return request
     End Function
 

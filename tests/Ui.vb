@@ -23,14 +23,19 @@ Friend Module Ui
 
     ''' <summary>Types "Name=value" pairs into the form's boxes, clicks its button and returns the form.</summary>
     Friend Function Compute(form As Form, button As String, ParamArray inputs() As String) As Form
+        Fill(form, inputs)
+        CType(form.Controls(button), Button).PerformClick()
+        Return form
+    End Function
+
+    ''' <summary>Shows the form and types "Name=value" pairs into its boxes.</summary>
+    Friend Sub Fill(form As Form, ParamArray inputs() As String)
         form.Show()
         For Each pair In inputs
             Dim parts = pair.Split("="c)
             form.Controls(parts(0)).Text = parts(1)
         Next
-        CType(form.Controls(button), Button).PerformClick()
-        Return form
-    End Function
+    End Sub
 
     Friend Function Result(form As Form, box As String) As Double
         Return CDbl(form.Controls(box).Text)
