@@ -1,8 +1,8 @@
 ' Stand-in for the SMTP server that HydrEau's access and password requests are sent to, which
-' cannot be reached here. Built on the SmtpServer package, it listens on 127.0.0.1, offers
+' cannot be reached here. Built on the SmtpServer package, it listens on 127.0.0.1 port 587, offers
 ' STARTTLS with the given certificate, takes AUTH and stores every message it receives as a file
 ' in the new/ folder of the given mail folder, where a run can read it.
-' Usage: SmtpStub <mail folder> <certificate.pfx> [port, 587 by default]
+' Usage: SmtpStub <mail folder> <certificate.pfx>
 Module SmtpStub
 
     Private Class FolderStore
@@ -25,17 +25,16 @@ Module SmtpStub
         Dim folder = Path.Combine(args(0), "new")
         Directory.CreateDirectory(folder)
         Dim certificate = X509CertificateLoader.LoadPkcs12FromFile(args(1), Nothing)
-        Dim port = If(args.Length > 2, CInt(args(2)), 587)
         ' Mono's SmtpClient offers TLS 1.0 only: openssl.cnf beside this file lets OpenSSL take it.
 #Disable Warning SYSLIB0039
         Dim protocols = Security.Authentication.SslProtocols.Tls Or Security.Authentication.SslProtocols.Tls11 Or Security.Authentication.SslProtocols.Tls12
 #Enable Warning SYSLIB0039
         Dim options = New SmtpServerOptionsBuilder().ServerName("localhost").Endpoint(
-            Sub(endpoint) endpoint.Endpoint(New IPEndPoint(IPAddress.Loopback, port)).Certificate(certificate).SupportedSslProtocols(protocols)).Build()
+            Sub(endpoint) endpoint.Endpoint(New IPEndPoint(IPAddress.Loopback, 587)).Certificate(certificate).SupportedSslProtocols(protocols)).Build()
         Dim services As New ComponentModel.ServiceProvider()
         services.Add(New FolderStore(folder))
         services.Add(New Authentication.DelegatingUserAuthenticator(Function(user, password) True))
-        Console.WriteLine("SMTP stand-in on 127.0.0.1:" & port & ", mail in " & folder)
+        Console.WriteLine("SMTP stand-in on 127.0.0.1:587, mail in " & folder)
         Call New SmtpServer.SmtpServer(options, services).StartAsync(CancellationToken.None).Wait()
     End Sub
 End Module
