@@ -18,4 +18,20 @@ Public Class SignInTests
         Dim about = Opens(DefaultForms.LoginForm1, "Button1", GetType(HydrEau.AboutBox1))
         Assert.Equal("HydrEau", CType(about, HydrEau.AboutBox1).LabelProductName.Text)
     End Sub
+
+    <Fact>
+    Public Sub ContactsShowsTheSupportAddress()
+        Dim login = DefaultForms.LoginForm1
+        login.Show()
+        Assert.Equal("Vous pouvez nous contacter via l'email suivant: support@mail.example",
+                     Dialog(Sub() login.Button3.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub CancelClosesTheSignInWindow()
+        Dim login = DefaultForms.LoginForm1
+        login.Show()
+        login.Cancel.PerformClick()
+        Assert.True(login.IsDisposed)
+    End Sub
 End Class
