@@ -25,9 +25,12 @@ Public Class Form2
         If (SaveFileDialog1.ShowDialog() = DialogResult.OK) Then
             ' Replaces any existing file of that name.
             Dim NoteCalcule As New System.IO.StreamWriter(SaveFileDialog1.FileName)
-            For Each Ligne In NoteDeCalcul()
-                NoteCalcule.WriteLine(Ligne + ControlChars.NewLine)
-            Next
+            NoteCalcule.WriteLine("La pompe se trouve " + ComboBox1.Text + ControlChars.NewLine)
+            NoteCalcule.WriteLine("Hauteur de refoulement en m est : " + HR.Text + "m" + ControlChars.NewLine)
+            NoteCalcule.WriteLine("Hauteur d'aspiration en m est : " + HA.Text + "m" + ControlChars.NewLine)
+            NoteCalcule.WriteLine("Perte de charge en m est : " + PR.Text + "m" + ControlChars.NewLine)
+            NoteCalcule.WriteLine("Pression de refoulement en m est : " + PRR.Text + "m" + ControlChars.NewLine)
+            NoteCalcule.WriteLine("HMT de la pompe en m est : " + HMT.Text + "m" + ControlChars.NewLine)
             NoteCalcule.Dispose()
         End If
     End Sub
@@ -39,14 +42,4 @@ Public Class Form2
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Form3.Show()
     End Sub
-
-    ' The lines of the calculation note, saved by Button2 and printed by Form3.
-    Friend Function NoteDeCalcul() As String()
-        Return {"La pompe se trouve " + ComboBox1.Text,
-            "Hauteur de refoulement en m est : " + HR.Text + "m",
-            "Hauteur d'aspiration en m est : " + HA.Text + "m",
-            "Perte de charge en m est : " + PR.Text + "m",
-            "Pression de refoulement en m est : " + PRR.Text + "m",
-            "HMT de la pompe en m est : " + HMT.Text + "m"}
-    End Function
 End Class
