@@ -4,8 +4,8 @@ Public Class CONTRACTION_BRUSQUE
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'Calcul du "K"
-        K.Text = 1 - (Val(CC.Text)) ^ 2
+        K.Text = 1 - (Val(CC.Text.Replace(",", "."))) ^ 2
         'Perte de charge singulliére 
-        PS.Text = (1 - (Val(CC.Text)) ^ 2) * ((Val(V.Text)) ^ 2) / (2 * Val(G.Text))
+        PS.Text = (1 - (Val(CC.Text.Replace(",", "."))) ^ 2) * ((Val(V.Text.Replace(",", "."))) ^ 2) / (2 * Val(G.Text.Replace(",", ".")))
     End Sub
 End Class

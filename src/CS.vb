@@ -6,7 +6,7 @@ Public Class CS
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         'Calcul de la Perte de charge
-        TextBox6.Text = Val(Lam.Text) * Val(L.Text) * (Val(V.Text)) ^ 2 / (2 * Val(G.Text) * Val(D.Text))
+        TextBox6.Text = Val(Lam.Text.Replace(",", ".")) * Val(L.Text.Replace(",", ".")) * (Val(V.Text.Replace(",", "."))) ^ 2 / (2 * Val(G.Text.Replace(",", ".")) * Val(D.Text.Replace(",", ".")))
 
     End Sub
 End Class

@@ -24,9 +24,9 @@ Public Class Déversoirs_à_seuils_épais
     ''' exception. Example: H = 0.5, B = 2 gives K = 0.7 + 0.18 × 0.25 = 0.745.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        K.Text = 0.7 + 0.18 * Val(H.Text) / Val(B.Text)
+        K.Text = 0.7 + 0.18 * Val(H.Text.Replace(",", ".")) / Val(B.Text.Replace(",", "."))
         ' Q recomputes K inline instead of reading it back from K.Text.
-        Q.Text = Val(µ.Text) * (0.7 + 0.18 * Val(H.Text) / Val(B.Text)) * Val(L.Text) * Val(H.Text) * Math.Sqrt(2 * Val(G.Text) * Val(H.Text))
+        Q.Text = Val(µ.Text.Replace(",", ".")) * (0.7 + 0.18 * Val(H.Text.Replace(",", ".")) / Val(B.Text.Replace(",", "."))) * Val(L.Text.Replace(",", ".")) * Val(H.Text.Replace(",", ".")) * Math.Sqrt(2 * Val(G.Text.Replace(",", ".")) * Val(H.Text.Replace(",", ".")))
     End Sub
 
     Private Sub Label6_Click(sender As Object, e As EventArgs) Handles Label6.Click

@@ -1,11 +1,11 @@
 Public Class ELARGISSEMENT_BRUSQUE
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Val reads only a leading number with a dot decimal, else 0. Example: A1=0.1, A2=0.2
+        ' A decimal comma is read as a dot; Val reads a leading number, else 0. Example: A1=0.1, A2=0.2
         ' gives K = 0.25 + 1/9 ≈ 0.361.
-        K.Text = ((1 - Val(A1.Text) / Val(A2.Text)) ^ 2) + 1 / 9
+        K.Text = ((1 - Val(A1.Text.Replace(",", ".")) / Val(A2.Text.Replace(",", "."))) ^ 2) + 1 / 9
         ' Recomputes K here rather than parsing K.Text back.
-        PS.Text = ((1 - Val(A1.Text) / Val(A2.Text)) ^ 2 + (1 / 9)) * Val(V.Text) ^ 2 / (2 * Val(G.Text))
+        PS.Text = ((1 - Val(A1.Text.Replace(",", ".")) / Val(A2.Text.Replace(",", "."))) ^ 2 + (1 / 9)) * Val(V.Text.Replace(",", ".")) ^ 2 / (2 * Val(G.Text.Replace(",", ".")))
     End Sub
 
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click

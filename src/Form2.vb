@@ -2,14 +2,14 @@ Public Class Form2
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Only exact item text matches; with no selection HMT keeps its old value.
         If ComboBox1.Text = "Sous le Réservoir" Then
-            ' Val reads only a leading number with "." as decimal point, so empty or text boxes
-            ' count as 0. Below the reservoir suction is subtracted: 10 - 3 + 2 + 5 = 14 m.
-            HMT.Text = Val(HR.Text) - Val(HA.Text) + Val(PR.Text) + Val(PRR.Text)
+            ' A decimal comma is read as a dot, and Val reads a leading number, so empty or
+            ' text boxes count as 0. Below the reservoir suction is subtracted: 10 - 3 + 2 + 5 = 14 m.
+            HMT.Text = Val(HR.Text.Replace(",", ".")) - Val(HA.Text.Replace(",", ".")) + Val(PR.Text.Replace(",", ".")) + Val(PRR.Text.Replace(",", "."))
 
         Else
             If ComboBox1.Text = "Sur le Réservoir" Then
                 ' Above it the same inputs give 20 m.
-                HMT.Text = Val(HR.Text) + Val(HA.Text) + Val(PR.Text) + Val(PRR.Text)
+                HMT.Text = Val(HR.Text.Replace(",", ".")) + Val(HA.Text.Replace(",", ".")) + Val(PR.Text.Replace(",", ".")) + Val(PRR.Text.Replace(",", "."))
             End If
 
         End If

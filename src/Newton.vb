@@ -1,11 +1,15 @@
 Imports System.Math
 Public Class Newton
     Private Sub SolveButton_Click(sender As Object, e As EventArgs) Handles SolveButton.Click
-        Dim x0 As Double = Double.Parse(TextBoxX0.Text)
-        Dim f As Func(Of Double, Double) = Function(x) x * x * x + x - 1
-        Dim epsilon As Double = Double.Parse(TextBoxEpsilon.Text)
-        Dim result As Double = NewtonMethod(f, x0, epsilon)
-        ResultLabel.Text = "La solution est : " & result.ToString()
+        Try
+            Dim x0 As Double = Double.Parse(TextBoxX0.Text)
+            Dim f As Func(Of Double, Double) = Function(x) x * x * x + x - 1
+            Dim epsilon As Double = Double.Parse(TextBoxEpsilon.Text)
+            Dim result As Double = NewtonMethod(f, x0, epsilon)
+            ResultLabel.Text = "La solution est : " & result.ToString()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Function NewtonMethod(f As Func(Of Double, Double), x0 As Double, epsilon As Double) As Double

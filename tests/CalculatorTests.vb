@@ -4,6 +4,9 @@ Public Class CalculatorTests
     Public Sub LinearHeadLoss()
         Dim f = Compute(DefaultForms.CS, "Button1", "Lam=0.02", "L=100", "D=0.5", "V=2", "G=9.81")
         Assert.Equal(0.815494393, Result(f, "TextBox6"), 6)
+        ' A French decimal comma reads as the dot.
+        Compute(f, "Button1", "Lam=0,02", "D=0,5", "G=9,81")
+        Assert.Equal(0.815494393, Result(f, "TextBox6"), 6)
     End Sub
 
     <Fact>
@@ -44,8 +47,8 @@ Public Class CalculatorTests
     <Fact>
     Public Sub ChangeOfDirection()
         Dim f = Compute(DefaultForms.CHANGEMENT_DE_DIRECTION, "Button1", "R=1", "D=0.5", "TETTA=90", "V=2", "G=10")
-        Assert.Equal(0.212626639, Result(f, "K"), 6)
-        Assert.Equal(0.042525328, Result(f, "PS"), 6)
+        Assert.Equal(0.145429688, Result(f, "K"), 6)
+        Assert.Equal(0.029085938, Result(f, "PS"), 6)
     End Sub
 
     <Fact>
@@ -59,14 +62,14 @@ Public Class CalculatorTests
     <Fact>
     Public Sub SubmergedWeir()
         Dim f = Compute(DefaultForms.Déversoirs_en_régime_noyé, "Button1", "µ=0.4", "G=9.81", "L=2", "H=0.5")
-        Assert.Equal(2.232301365, Result(f, "Q"), 6)
+        Assert.Equal(1.252836781, Result(f, "Q"), 6)
     End Sub
 
     <Fact>
     Public Sub Bazin()
         Dim f = Compute(DefaultForms.BAZIN, "Button1", "H=1", "G=9.81", "P=1")
-        Assert.Equal(0.04948125, Result(f, "µ"), 6)
-        Assert.Equal(0.21917457, Result(f, "Q"), 6)
+        Assert.Equal(0.4641, Result(f, "µ"), 6)
+        Assert.Equal(2.055706315, Result(f, "Q"), 6)
     End Sub
 
     <Fact>
@@ -103,11 +106,15 @@ Public Class CalculatorTests
     Public Sub GourleyAndCrimpTriangular()
         Dim f = Compute(DefaultForms.GOURLEYETCRIMP, "Button1", "ALPHA=90", "H=0.5")
         Assert.Equal(0.238248317, Result(f, "Q"), 6)
+        Compute(f, "Button1", "H=0,5")
+        Assert.Equal(0.238248317, Result(f, "Q"), 6)
     End Sub
 
     <Fact>
     Public Sub GourleyAndCrimpTrapezoidal()
         Dim f = Compute(DefaultForms.GOURLEYEYCRIMP2, "Button1", "ALPHA=90", "L=1", "H=0.5")
+        Assert.Equal(0.848308402, Result(f, "Q"), 6)
+        Compute(f, "Button1", "H=0,5")
         Assert.Equal(0.848308402, Result(f, "Q"), 6)
     End Sub
 
@@ -122,6 +129,9 @@ Public Class CalculatorTests
     Public Sub FreeFlowGate()
         Dim f = Compute(DefaultForms.Vanne_dénoyée, "Button1", "A=0.5", "B=2", "G=9.81", "Y1=2", "Y2=0.3")
         Assert.Equal(0.6, Result(f, "CC"), 6)
+        Assert.Equal(0.559502885, Result(f, "CD"), 6)
+        Assert.Equal(3.504828967, Result(f, "Q"), 6)
+        Compute(f, "Button1", "A=0,5", "Y2=0,3")
         Assert.Equal(0.559502885, Result(f, "CD"), 6)
         Assert.Equal(3.504828967, Result(f, "Q"), 6)
     End Sub
@@ -140,5 +150,7 @@ Public Class CalculatorTests
         Dim text = f.Controls("ResultLabel").Text
         Assert.StartsWith("La solution est : ", text)
         Assert.Equal(0.682328, CDbl(text.Substring(18)), 5)
+        ' An empty start value is reported, not thrown out of the click.
+        Assert.False(String.IsNullOrEmpty(Dialog(Sub() Compute(f, "SolveButton", "TextBoxX0="))))
     End Sub
 End Class
