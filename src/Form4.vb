@@ -11,25 +11,26 @@ Public Class Form4
     ''' here catches exceptions, so a failed Open or ExecuteNonQuery leaves the form open.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim BDConnexion As SqlConnection = New SqlConnection("Data source=sqlserver.example\SQLEXPRESS;Database=SBA;Integrated Security=True")
-        Dim Commande As SqlCommand = New SqlCommand()
-        BDConnexion.Open()
-        Commande.CommandText = "insert into INFO (NOM,PRENOM,EMAIL,TELEPHONE,PROFESSION,PAYS,VILLE,USERNAME,PASSWORD,MESSAGE)VALUES(@NOM,@PRENOM,@EMAIL,@TELEPHONE,@PROFESSION,@PAYS,@VILLE,@USERNAME,@PASSWORD,@MESSAGE)"
-        Commande.Parameters.AddWithValue("@NOM", NOM.Text)
-        Commande.Parameters.AddWithValue("@PRENOM", PRENOM.Text)
-        Commande.Parameters.AddWithValue("@EMAIL", EMAIL.Text)
-        Commande.Parameters.AddWithValue("@TELEPHONE", TELEPHONE.Text)
-        Commande.Parameters.AddWithValue("@PROFESSION", PROFESSION.Text)
-        Commande.Parameters.AddWithValue("@PAYS", PAYS.Text)
-        Commande.Parameters.AddWithValue("@VILLE", VILLE.Text)
-        ' The USERNAME and PASSWORD boxes hold the "Société" and "Poste" fields, and the columns
-        ' take them under those names. OBJET is not stored.
-        Commande.Parameters.AddWithValue("@USERNAME", USERNAME.Text)
-        Commande.Parameters.AddWithValue("@PASSWORD", PASSWORD.Text)
-        Commande.Parameters.AddWithValue("@MESSAGE", MESSAGE.Text)
-        Commande.Connection = BDConnexion
-        Commande.ExecuteNonQuery()
-        BDConnexion.Close()
+        Using BDConnexion As SqlConnection = New SqlConnection("Data source=sqlserver.example\SQLEXPRESS;Database=SBA;Integrated Security=True")
+            Dim Commande As SqlCommand = New SqlCommand()
+            BDConnexion.Open()
+            Commande.CommandText = "insert into INFO (NOM,PRENOM,EMAIL,TELEPHONE,PROFESSION,PAYS,VILLE,USERNAME,PASSWORD,MESSAGE)VALUES(@NOM,@PRENOM,@EMAIL,@TELEPHONE,@PROFESSION,@PAYS,@VILLE,@USERNAME,@PASSWORD,@MESSAGE)"
+            Commande.Parameters.AddWithValue("@NOM", NOM.Text)
+            Commande.Parameters.AddWithValue("@PRENOM", PRENOM.Text)
+            Commande.Parameters.AddWithValue("@EMAIL", EMAIL.Text)
+            Commande.Parameters.AddWithValue("@TELEPHONE", TELEPHONE.Text)
+            Commande.Parameters.AddWithValue("@PROFESSION", PROFESSION.Text)
+            Commande.Parameters.AddWithValue("@PAYS", PAYS.Text)
+            Commande.Parameters.AddWithValue("@VILLE", VILLE.Text)
+            ' The USERNAME and PASSWORD boxes hold the "Société" and "Poste" fields, and the columns
+            ' take them under those names. OBJET is not stored.
+            Commande.Parameters.AddWithValue("@USERNAME", USERNAME.Text)
+            Commande.Parameters.AddWithValue("@PASSWORD", PASSWORD.Text)
+            Commande.Parameters.AddWithValue("@MESSAGE", MESSAGE.Text)
+            Commande.Connection = BDConnexion
+            Commande.ExecuteNonQuery()
+            BDConnexion.Close()
+        End Using
         ' The confirmation box shows after Close, once the insert has succeeded.
         Me.Close()
         MsgBox("Ajouté avec Succès")
@@ -49,24 +50,24 @@ Public Class Form4
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
 
         Try
-            Dim mail As New MailMessage()
-            Dim Smtpserver As New SmtpClient()
-            mail.From = New MailAddress("contact@support.example")
-            mail.To.Add("contact@support.example")
-            mail.Subject = "Demande d'accés à l'Application HydrEau"
-            ' "Société" comes from USERNAME.Text and "Poste" from PASSWORD.Text. The body opens
-            ' with the visitor's address, which appears again under "Email".
-            mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
-            ' SmtpClient with EnableSsl uses STARTTLS on port 587. The string converts implicitly
-            ' to Integer.
-            Smtpserver.Port = "587"
-            Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", "<SMTP_PASSWORD>")
-            Smtpserver.EnableSsl = True
-            Smtpserver.Send(mail)
-            MsgBox("Votre message a été envoyé par succès on va vous répondre le plus top possible par notre adresse email contact@support.example  merci de verrifier votre boite email ou spam")
-            ' The form closes only after Send returns. On an exception the form stays open with
-            ' its fields intact.
-            Me.Close()
+            Using mail As New MailMessage(), Smtpserver As New SmtpClient()
+                mail.From = New MailAddress("contact@support.example")
+                mail.To.Add("contact@support.example")
+                mail.Subject = "Demande d'accés à l'Application HydrEau"
+                ' "Société" comes from USERNAME.Text and "Poste" from PASSWORD.Text. The body opens
+                ' with the visitor's address, which appears again under "Email".
+                mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
+                ' SmtpClient with EnableSsl uses STARTTLS on port 587. The string converts implicitly
+                ' to Integer.
+                Smtpserver.Port = "587"
+                Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", ConfigurationManager.AppSettings("ContactMailPassword"))
+                Smtpserver.EnableSsl = True
+                Smtpserver.Send(mail)
+                MsgBox("Votre message a été envoyé par succès on va vous répondre le plus top possible par notre adresse email contact@support.example  merci de verrifier votre boite email ou spam")
+                ' The form closes only after Send returns. On an exception the form stays open with
+                ' its fields intact.
+                Me.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -76,18 +77,18 @@ Public Class Form4
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
-            Dim mail As New MailMessage()
-            Dim Smtpserver As New SmtpClient()
-            mail.From = New MailAddress("contact@support.example")
-            mail.To.Add("contact@support.example")
-            mail.Subject = "Demande d'accés à l'Application HydrEau"
-            mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
-            Smtpserver.Port = "587"
-            Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", "<SMTP_PASSWORD>")
-            Smtpserver.EnableSsl = True
-            Smtpserver.Send(mail)
-            MsgBox("Votre message a été envoyé par succès on va vous répondre le plus top possible merci de verrifié votre boite email")
-            Me.Close()
+            Using mail As New MailMessage(), Smtpserver As New SmtpClient()
+                mail.From = New MailAddress("contact@support.example")
+                mail.To.Add("contact@support.example")
+                mail.Subject = "Demande d'accés à l'Application HydrEau"
+                mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
+                Smtpserver.Port = "587"
+                Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", ConfigurationManager.AppSettings("ContactMailPassword"))
+                Smtpserver.EnableSsl = True
+                Smtpserver.Send(mail)
+                MsgBox("Votre message a été envoyé par succès on va vous répondre le plus top possible merci de verrifié votre boite email")
+                Me.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
