@@ -3,7 +3,7 @@ Public Class Déversoirs_à_seuils_épais
 
     End Sub
 
-    Private Sub PS_TextChanged(sender As Object, e As EventArgs) Handles Q.TextChanged
+    Private Sub Q_TextChanged(sender As Object, e As EventArgs) Handles Q.TextChanged
 
     End Sub
 
@@ -11,7 +11,7 @@ Public Class Déversoirs_à_seuils_épais
 
     End Sub
 
-    Private Sub V_TextChanged(sender As Object, e As EventArgs) Handles H.TextChanged, µ.TextChanged
+    Private Sub H_TextChanged(sender As Object, e As EventArgs) Handles H.TextChanged, µ.TextChanged
 
     End Sub
 
