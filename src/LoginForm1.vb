@@ -57,8 +57,6 @@ Public Class LoginForm1
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        Dim result As MsgBoxResult
-
-        result = MsgBox("Vous pouvez nous contacter via l'email suivant: support@mail.example")
+        MsgBox("Vous pouvez nous contacter via l'email suivant: support@mail.example")
     End Sub
 End Class
