@@ -57,9 +57,8 @@ Public Class Form4
                 ' "Société" comes from USERNAME.Text and "Poste" from PASSWORD.Text. The body opens
                 ' with the visitor's address, which appears again under "Email".
                 mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
-                ' SmtpClient with EnableSsl uses STARTTLS on port 587. The string converts implicitly
-                ' to Integer.
-                Smtpserver.Port = "587"
+                ' SmtpClient with EnableSsl uses STARTTLS on port 587.
+                Smtpserver.Port = 587
                 Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", ConfigurationManager.AppSettings("ContactMailPassword"))
                 Smtpserver.EnableSsl = True
                 Smtpserver.Send(mail)
@@ -82,7 +81,7 @@ Public Class Form4
                 mail.To.Add("contact@support.example")
                 mail.Subject = "Demande d'accés à l'Application HydrEau"
                 mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
-                Smtpserver.Port = "587"
+                Smtpserver.Port = 587
                 Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", ConfigurationManager.AppSettings("ContactMailPassword"))
                 Smtpserver.EnableSsl = True
                 Smtpserver.Send(mail)

@@ -15,12 +15,10 @@ Public Class MOTPASSOUBLI
                 SMTP.UseDefaultCredentials = False
 
                 SMTP.Credentials = New Net.NetworkCredential("support@mail.example", ConfigurationManager.AppSettings("SupportMailPassword"))
-                ' The string is converted to an Integer. SmtpClient only speaks STARTTLS, so 587 works
-                ' with EnableSsl but 465 would not.
-                SMTP.Port = "587" 'TLS = 587 'SSL = 465
+                ' SmtpClient only speaks STARTTLS, so 587 works with EnableSsl but 465 would not.
+                SMTP.Port = 587 'TLS = 587 'SSL = 465
                 SMTP.EnableSsl = True
 
-                Message = New MailMessage
                 Message.From = New MailAddress("support@mail.example")
                 Message.To.Add("support@mail.example")
                 Message.Subject = "Demande de mot de passe" 'this text goes in Subject
