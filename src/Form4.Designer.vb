@@ -46,8 +46,8 @@ Partial Class Form4
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.USERNAME = New System.Windows.Forms.TextBox()
-        Me.PASSWORD = New System.Windows.Forms.TextBox()
+        Me.SOCIETE = New System.Windows.Forms.TextBox()
+        Me.POSTE = New System.Windows.Forms.TextBox()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.OBJET = New System.Windows.Forms.TextBox()
@@ -257,19 +257,19 @@ Partial Class Form4
         Me.Label14.TabIndex = 0
         Me.Label14.Text = "&Poste"
         '
-        'USERNAME
+        'SOCIETE
         '
-        Me.USERNAME.Location = New System.Drawing.Point(106, 205)
-        Me.USERNAME.Name = "USERNAME"
-        Me.USERNAME.Size = New System.Drawing.Size(305, 20)
-        Me.USERNAME.TabIndex = 1
+        Me.SOCIETE.Location = New System.Drawing.Point(106, 205)
+        Me.SOCIETE.Name = "SOCIETE"
+        Me.SOCIETE.Size = New System.Drawing.Size(305, 20)
+        Me.SOCIETE.TabIndex = 1
         '
-        'PASSWORD
+        'POSTE
         '
-        Me.PASSWORD.Location = New System.Drawing.Point(106, 231)
-        Me.PASSWORD.Name = "PASSWORD"
-        Me.PASSWORD.Size = New System.Drawing.Size(305, 20)
-        Me.PASSWORD.TabIndex = 1
+        Me.POSTE.Location = New System.Drawing.Point(106, 231)
+        Me.POSTE.Name = "POSTE"
+        Me.POSTE.Size = New System.Drawing.Size(305, 20)
+        Me.POSTE.TabIndex = 1
         '
         'Button2
         '
@@ -320,9 +320,9 @@ Partial Class Form4
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.MESSAGE)
-        Me.Controls.Add(Me.PASSWORD)
+        Me.Controls.Add(Me.POSTE)
         Me.Controls.Add(Me.VILLE)
-        Me.Controls.Add(Me.USERNAME)
+        Me.Controls.Add(Me.SOCIETE)
         Me.Controls.Add(Me.PAYS)
         Me.Controls.Add(Me.PROFESSION)
         Me.Controls.Add(Me.TELEPHONE)
@@ -377,8 +377,8 @@ Partial Class Form4
     Friend WithEvents Label12 As Label
     Friend WithEvents Label13 As Label
     Friend WithEvents Label14 As Label
-    Friend WithEvents USERNAME As TextBox
-    Friend WithEvents PASSWORD As TextBox
+    Friend WithEvents SOCIETE As TextBox
+    Friend WithEvents POSTE As TextBox
     Friend WithEvents Button2 As Button
     Friend WithEvents Label15 As Label
     Friend WithEvents OBJET As TextBox

@@ -22,10 +22,10 @@ Public Class Form4
             Commande.Parameters.AddWithValue("@PROFESSION", PROFESSION.Text)
             Commande.Parameters.AddWithValue("@PAYS", PAYS.Text)
             Commande.Parameters.AddWithValue("@VILLE", VILLE.Text)
-            ' The USERNAME and PASSWORD boxes hold the "Société" and "Poste" fields, and the columns
-            ' take them under those names. OBJET is not stored.
-            Commande.Parameters.AddWithValue("@USERNAME", USERNAME.Text)
-            Commande.Parameters.AddWithValue("@PASSWORD", PASSWORD.Text)
+            ' The USERNAME and PASSWORD columns take the "Société" and "Poste" boxes. OBJET is not
+            ' stored.
+            Commande.Parameters.AddWithValue("@USERNAME", SOCIETE.Text)
+            Commande.Parameters.AddWithValue("@PASSWORD", POSTE.Text)
             Commande.Parameters.AddWithValue("@MESSAGE", MESSAGE.Text)
             Commande.Connection = BDConnexion
             Commande.ExecuteNonQuery()
@@ -54,9 +54,8 @@ Public Class Form4
                 mail.From = New MailAddress("contact@support.example")
                 mail.To.Add("contact@support.example")
                 mail.Subject = "Demande d'accés à l'Application HydrEau"
-                ' "Société" comes from USERNAME.Text and "Poste" from PASSWORD.Text. The body opens
-                ' with the visitor's address, which appears again under "Email".
-                mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
+                ' The body opens with the visitor's address, which appears again under "Email".
+                mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & SOCIETE.Text & vbNewLine & "Poste : " & POSTE.Text & vbNewLine & "Message :" & MESSAGE.Text
                 ' SmtpClient with EnableSsl uses STARTTLS on port 587.
                 Smtpserver.Port = 587
                 Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", ConfigurationManager.AppSettings("ContactMailPassword"))
@@ -80,7 +79,7 @@ Public Class Form4
                 mail.From = New MailAddress("contact@support.example")
                 mail.To.Add("contact@support.example")
                 mail.Subject = "Demande d'accés à l'Application HydrEau"
-                mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & USERNAME.Text & vbNewLine & "Poste : " & PASSWORD.Text & vbNewLine & "Message :" & MESSAGE.Text
+                mail.Body = EMAIL.Text & vbNewLine & "Send you the following informations " & vbNewLine & "Object: " & OBJET.Text & vbNewLine & "Téléphone " & TELEPHONE.Text & vbNewLine & "Email : " & EMAIL.Text & vbNewLine & "Profession" & PROFESSION.Text & vbNewLine & "Prénom" & PRENOM.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Pays" & PAYS.Text & vbNewLine & "Ville" & VILLE.Text & vbNewLine & "Société" & SOCIETE.Text & vbNewLine & "Poste : " & POSTE.Text & vbNewLine & "Message :" & MESSAGE.Text
                 Smtpserver.Port = 587
                 Smtpserver.Credentials = New System.Net.NetworkCredential("contact@support.example", ConfigurationManager.AppSettings("ContactMailPassword"))
                 Smtpserver.EnableSsl = True
@@ -94,7 +93,7 @@ Public Class Form4
         End Try
     End Sub
 
-    Private Sub PASSWORD_TextChanged(sender As Object, e As EventArgs) Handles PASSWORD.TextChanged
+    Private Sub POSTE_TextChanged(sender As Object, e As EventArgs) Handles POSTE.TextChanged
 
     End Sub
 End Class

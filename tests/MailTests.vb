@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Public Class MailTests
     Private Shared ReadOnly Stubs As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
     Private Shared ReadOnly Fields As String() = {"NOM=Dupont", "PRENOM=Jeanne", "EMAIL=jeanne@bureau.example", "TELEPHONE=0102030405",
-        "PROFESSION=Hydraulicienne", "PAYS=France", "VILLE=Lyon", "USERNAME=Bureau Eau", "PASSWORD=Cheffe de projet", "OBJET=Accès", "MESSAGE=Bonjour"}
+        "PROFESSION=Hydraulicienne", "PAYS=France", "VILLE=Lyon", "SOCIETE=Bureau Eau", "POSTE=Cheffe de projet", "OBJET=Accès", "MESSAGE=Bonjour"}
 
     ''' <summary>Runs the click and returns its message and the one mail that reached the stand-in.</summary>
     Private Shared Function Send(click As Action) As (Message As String, Mail As String)
